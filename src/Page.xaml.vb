@@ -109,4 +109,19 @@ Partial Public Class Page
     Friend WithEvents Line_40 As System.Windows.Shapes.Path
 #End Region
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Loads Page.xaml and gives every WithEvents field the element of the same name, so that
+    ''' Handles clauses bind.
+    ''' </summary>
+    Public Sub InitializeComponent()
+        Application.LoadComponent(Me, New Uri("/SilverlightApplication6;component/Page.xaml", UriKind.Relative))
+        For Each field In GetType(Page).GetProperties(System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.DeclaredOnly)
+            field.SetValue(Me, FindName(field.Name))
+        Next
+    End Sub
+
 End Class

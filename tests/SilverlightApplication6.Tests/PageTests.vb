@@ -1,0 +1,28 @@
+Public Class PageTests
+
+    Private Shared ReadOnly Toppings As String() = {"ebiten", "yasaiten", "tamago", "jakoten", "agemaki"}
+
+    Private Shared Function StartPage() As Page
+        Dim app As New App()
+        app.RaiseStartup()
+        Return Assert.IsType(Of Page)(app.RootVisual)
+    End Function
+
+    Private Shared Function Visibilities(ByVal page As Page) As Visibility()
+        Return Toppings.Select(Function(name) CType(page.FindName(name), UIElement).Visibility).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StartupShowsPlainUdonWithEveryFieldBound()
+        Dim page = StartPage()
+        Dim fields = GetType(Page).GetProperties(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+        Assert.Equal(3144, fields.Length)
+        For Each field In fields
+            Dim element = field.GetValue(page)
+            Assert.IsAssignableFrom(field.PropertyType, element)
+            Assert.Equal(field.Name, CType(element, FrameworkElement).Name)
+        Next
+        Assert.All(Visibilities(page), Sub(v) Assert.Equal(Visibility.Collapsed, v))
+    End Sub
+
+End Class

@@ -124,4 +124,32 @@ Partial Public Class Page
         Next
     End Sub
 
+    Private Sub menu_ebiten_MouseLeftButtonDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles menu_ebiten.MouseLeftButtonDown
+        ebiten.Visibility = Visibility.Visible
+    End Sub
+
+    Private Sub menu_yasaiten_MouseLeftButtonDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles menu_yasaiten.MouseLeftButtonDown
+        yasaiten.Visibility = Visibility.Visible
+    End Sub
+
+    Private Sub menu_tamago_MouseLeftButtonDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles menu_tamago.MouseLeftButtonDown
+        tamago.Visibility = Visibility.Visible
+    End Sub
+
+    Private Sub menu_jakoten_MouseLeftButtonDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles menu_jakoten.MouseLeftButtonDown
+        jakoten.Visibility = Visibility.Visible
+    End Sub
+
+    Private Sub menu_agemaki_MouseLeftButtonDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles menu_agemaki.MouseLeftButtonDown
+        agemaki.Visibility = Visibility.Visible
+    End Sub
+
+    Private Sub menu_reset_MouseLeftButtonDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles menu_reset.MouseLeftButtonDown
+        ebiten.Visibility = Visibility.Collapsed
+        yasaiten.Visibility = Visibility.Collapsed
+        tamago.Visibility = Visibility.Collapsed
+        jakoten.Visibility = Visibility.Collapsed
+        agemaki.Visibility = Visibility.Collapsed
+    End Sub
+
 End Class

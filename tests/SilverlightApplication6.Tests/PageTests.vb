@@ -24,5 +24,24 @@ Public Class PageTests
         Next
         Assert.All(Visibilities(page), Sub(v) Assert.Equal(Visibility.Collapsed, v))
     End Sub
+    <Fact>
+    Public Sub EachMenuButtonAddsItsToppingOnly()
+        Dim page = StartPage()
+        For i = 0 To Toppings.Length - 1
+            CType(page.FindName("menu_" & Toppings(i)), UIElement).RaiseMouseLeftButtonDown()
+            Dim shown = Visibilities(page)
+            Assert.All(shown.Take(i + 1), Sub(v) Assert.Equal(Visibility.Visible, v))
+            Assert.All(shown.Skip(i + 1), Sub(v) Assert.Equal(Visibility.Collapsed, v))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ResetTakesEveryToppingOff()
+        Dim page = StartPage()
+        CType(page.FindName("menu_ebiten"), UIElement).RaiseMouseLeftButtonDown()
+        CType(page.FindName("menu_agemaki"), UIElement).RaiseMouseLeftButtonDown()
+        CType(page.FindName("menu_reset"), UIElement).RaiseMouseLeftButtonDown()
+        Assert.All(Visibilities(page), Sub(v) Assert.Equal(Visibility.Collapsed, v))
+    End Sub
 
 End Class

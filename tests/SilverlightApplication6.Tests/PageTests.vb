@@ -24,6 +24,7 @@ Public Class PageTests
         Next
         Assert.All(Visibilities(page), Sub(v) Assert.Equal(Visibility.Collapsed, v))
     End Sub
+
     <Fact>
     Public Sub EachMenuButtonAddsItsToppingOnly()
         Dim page = StartPage()

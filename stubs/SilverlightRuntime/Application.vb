@@ -42,7 +42,7 @@ Namespace System.Windows
                     names.Add(attribute.Value, element)
                 Else
                     Dim target = element.GetType().GetProperty(attribute.Name.LocalName)
-                    target.SetValue(element, If(target.PropertyType.IsEnum, [Enum].Parse(target.PropertyType, attribute.Value), CObj(attribute.Value)))
+                    target.SetValue(element, If(target.PropertyType.IsEnum, [Enum].Parse(target.PropertyType, attribute.Value), attribute.Value))
                 End If
             Next
             For Each childXaml In xaml.Elements()
